@@ -1,0 +1,5 @@
+namespace serviceuse.pririVik {
+    /// <remarks/>
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42")]
+    public delegate void GetFoldersAndDocumentsCompletedEventHandler(object sender, GetFoldersAndDocumentsCompletedEventArgs e);
+}
