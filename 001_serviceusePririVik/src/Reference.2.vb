@@ -12,6 +12,27 @@ Imports System.Xml.Serialization
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
 <System.Diagnostics.DebuggerStepThroughAttribute()>  _
 <System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class RestoreRecycleBinItemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
 Public Partial Class GetRecycleBinContentCompletedEventArgs
     Inherits System.ComponentModel.AsyncCompletedEventArgs
     
@@ -993,6 +1014,363 @@ Public Partial Class SearchCompletedEventArgs
         Get
             ' Moving the cast above this line would let a failed call return whatever
             ' results(0) holds instead of raising its error.
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetNextSearchPageCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetPreviousSearchPageCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetPropertySetDefinitionsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetPropertySetDefinitions1CompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetPropertySetFieldOptionsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetPropertySetDefinitionCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class CreatePropertySetDefinitionCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class UpdatePropertySetDefinitionCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class DeletePropertySetDefinitionCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class AddPropertySetFieldCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class SetPropertySetLookupFieldParametersForMYSQLCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class SetPropertySetLookupFieldParametersForSQLServerCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class SetPropertySetLookupFieldParametersForORACLECompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class AddPropertySetFieldOptionCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class DeletePropertySetFieldOptionCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class DeletePropertySetFieldCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Xml.XmlNode)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Partial Class GetDocumentTypesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Xml.XmlNode
+        Get
             Me.RaiseExceptionIfNecessary
             Return CType(Me.results(0),System.Xml.XmlNode)
         End Get

@@ -16,7 +16,7 @@ Partial Public Class srv
     ''' apart, and the same object cannot be reused while an earlier call with it is still
     ''' pending.
     ''' </summary>
-    Public Sub DeleteDomainAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal userState As Object)
+    Public Overloads Sub DeleteDomainAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal userState As Object)
         ' Assigning only when the field is Nothing keeps a single delegate for the life of the
         ' instance instead of allocating one per call.
         If (Me.DeleteDomainOperationCompleted Is Nothing) Then
@@ -436,6 +436,376 @@ Partial Public Class srv
     ''' </summary>
     Public Overloads Sub CreateUserAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal UserName As String, ByVal FirstName As String, ByVal LastName As String, ByVal EmailAddress As String, ByVal Password As String, ByVal ReadOnlyUser As Boolean, ByVal AuthenticationSource As String)
         Me.CreateUserAsync(AuthenticationTicket, DomainName, UserName, FirstName, LastName, EmailAddress, Password, ReadOnlyUser, AuthenticationSource, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub CreateUserAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal UserName As String, ByVal FirstName As String, ByVal LastName As String, ByVal EmailAddress As String, ByVal Password As String, ByVal ReadOnlyUser As Boolean, ByVal AuthenticationSource As String, ByVal userState As Object)
+        If (Me.CreateUserOperationCompleted Is Nothing) Then
+            Me.CreateUserOperationCompleted = AddressOf Me.OnCreateUserOperationCompleted
+        End If
+        ' The password travels as one of the nine positional values. The order must match the
+        ' signature in the same way as in CreateUser.
+        Me.InvokeAsync("CreateUser", New Object() {AuthenticationTicket, DomainName, UserName, FirstName, LastName, EmailAddress, Password, ReadOnlyUser, AuthenticationSource}, Me.CreateUserOperationCompleted, userState)
+    End Sub
+    
+    '''<remarks/>
+    Private Sub OnCreateUserOperationCompleted(ByVal arg As Object) 
+        If (Not (Me.CreateUserCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CreateUserCompleted(Me, New CreateUserCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/UpdateUserProfile", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function UpdateUserProfile(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewUserName As String, ByVal NewFirstName As String, ByVal NewLastName As String, ByVal AuthenticateSource As String) As System.Xml.XmlNode
+        ' This element is named AuthenticateSource, while CreateUser uses
+        ' AuthenticationSource, because each name comes from its own signature. Making the two
+        ' spellings match would change what this request sends.
+        Dim results() As Object = Me.Invoke("UpdateUserProfile", New Object() {AuthenticationTicket, UserName, NewUserName, NewFirstName, NewLastName, AuthenticateSource})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    '''<remarks/>
+    Public Function BeginUpdateUserProfile(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewUserName As String, ByVal NewFirstName As String, ByVal NewLastName As String, ByVal AuthenticateSource As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("UpdateUserProfile", New Object() {AuthenticationTicket, UserName, NewUserName, NewFirstName, NewLastName, AuthenticateSource}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
+    Public Function EndUpdateUserProfile(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub UpdateUserProfileAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewUserName As String, ByVal NewFirstName As String, ByVal NewLastName As String, ByVal AuthenticateSource As String)
+        Me.UpdateUserProfileAsync(AuthenticationTicket, UserName, NewUserName, NewFirstName, NewLastName, AuthenticateSource, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub UpdateUserProfileAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewUserName As String, ByVal NewFirstName As String, ByVal NewLastName As String, ByVal AuthenticateSource As String, ByVal userState As Object)
+        If (Me.UpdateUserProfileOperationCompleted Is Nothing) Then
+            Me.UpdateUserProfileOperationCompleted = AddressOf Me.OnUpdateUserProfileOperationCompleted
+        End If
+        ' Six positional values. Putting NewUserName and UserName in the wrong order would
+        ' send one value under the other's element name.
+        Me.InvokeAsync("UpdateUserProfile", New Object() {AuthenticationTicket, UserName, NewUserName, NewFirstName, NewLastName, AuthenticateSource}, Me.UpdateUserProfileOperationCompleted, userState)
+    End Sub
+    
+    '''<remarks/>
+    Private Sub OnUpdateUserProfileOperationCompleted(ByVal arg As Object) 
+        If (Not (Me.UpdateUserProfileCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent UpdateUserProfileCompleted(Me, New UpdateUserProfileCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ChangeUserStatus", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ChangeUserStatus(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal StatusCode As Integer) As System.Xml.XmlNode
+        ' StatusCode is sent exactly as given. No value is checked or restricted before the
+        ' request goes out.
+        Dim results() As Object = Me.Invoke("ChangeUserStatus", New Object() {AuthenticationTicket, UserName, StatusCode})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    '''<remarks/>
+    Public Function BeginChangeUserStatus(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal StatusCode As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("ChangeUserStatus", New Object() {AuthenticationTicket, UserName, StatusCode}, callback, asyncState)
+    End Function
+    
+    '''<remarks/>
+    Public Function EndChangeUserStatus(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub ChangeUserStatusAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal StatusCode As Integer)
+        Me.ChangeUserStatusAsync(AuthenticationTicket, UserName, StatusCode, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub ChangeUserStatusAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal StatusCode As Integer, ByVal userState As Object)
+        If (Me.ChangeUserStatusOperationCompleted Is Nothing) Then
+            Me.ChangeUserStatusOperationCompleted = AddressOf Me.OnChangeUserStatusOperationCompleted
+        End If
+        ' Follows the ArchiveDomainAsync pattern: the cached delegate, the context captured at
+        ' the start of the call, and userState as the only way to tell overlapping calls
+        ' apart.
+        Me.InvokeAsync("ChangeUserStatus", New Object() {AuthenticationTicket, UserName, StatusCode}, Me.ChangeUserStatusOperationCompleted, userState)
+    End Sub
+    
+    '''<remarks/>
+    Private Sub OnChangeUserStatusOperationCompleted(ByVal arg As Object) 
+        If (Not (Me.ChangeUserStatusCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ChangeUserStatusCompleted(Me, New ChangeUserStatusCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ChangeUserPassword", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ChangeUserPassword(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewPassword As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("ChangeUserPassword", New Object() {AuthenticationTicket, UserName, NewPassword})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginChangeUserPassword(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewPassword As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("ChangeUserPassword", New Object() {AuthenticationTicket, UserName, NewPassword}, callback, asyncState)
+    End Function
+    
+    Public Function EndChangeUserPassword(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub ChangeUserPasswordAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewPassword As String)
+        Me.ChangeUserPasswordAsync(AuthenticationTicket, UserName, NewPassword, Nothing)
+    End Sub
+    
+    Public Overloads Sub ChangeUserPasswordAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewPassword As String, ByVal userState As Object)
+        If (Me.ChangeUserPasswordOperationCompleted Is Nothing) Then
+            Me.ChangeUserPasswordOperationCompleted = AddressOf Me.OnChangeUserPasswordOperationCompleted
+        End If
+        Me.InvokeAsync("ChangeUserPassword", New Object() {AuthenticationTicket, UserName, NewPassword}, Me.ChangeUserPasswordOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnChangeUserPasswordOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ChangeUserPasswordCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ChangeUserPasswordCompleted(Me, New ChangeUserPasswordCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/UpdateUserEmail", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function UpdateUserEmail(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewEmailAddress As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("UpdateUserEmail", New Object() {AuthenticationTicket, UserName, NewEmailAddress})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginUpdateUserEmail(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewEmailAddress As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("UpdateUserEmail", New Object() {AuthenticationTicket, UserName, NewEmailAddress}, callback, asyncState)
+    End Function
+    
+    Public Function EndUpdateUserEmail(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub UpdateUserEmailAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewEmailAddress As String)
+        Me.UpdateUserEmailAsync(AuthenticationTicket, UserName, NewEmailAddress, Nothing)
+    End Sub
+    
+    Public Overloads Sub UpdateUserEmailAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal NewEmailAddress As String, ByVal userState As Object)
+        If (Me.UpdateUserEmailOperationCompleted Is Nothing) Then
+            Me.UpdateUserEmailOperationCompleted = AddressOf Me.OnUpdateUserEmailOperationCompleted
+        End If
+        Me.InvokeAsync("UpdateUserEmail", New Object() {AuthenticationTicket, UserName, NewEmailAddress}, Me.UpdateUserEmailOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnUpdateUserEmailOperationCompleted(ByVal arg As Object)
+        If (Not (Me.UpdateUserEmailCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent UpdateUserEmailCompleted(Me, New UpdateUserEmailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/UpdateUserPreferences", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function UpdateUserPreferences(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal xmlPreferences As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("UpdateUserPreferences", New Object() {AuthenticationTicket, UserName, xmlPreferences})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginUpdateUserPreferences(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal xmlPreferences As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("UpdateUserPreferences", New Object() {AuthenticationTicket, UserName, xmlPreferences}, callback, asyncState)
+    End Function
+    
+    Public Function EndUpdateUserPreferences(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub UpdateUserPreferencesAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal xmlPreferences As String)
+        Me.UpdateUserPreferencesAsync(AuthenticationTicket, UserName, xmlPreferences, Nothing)
+    End Sub
+    
+    Public Overloads Sub UpdateUserPreferencesAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal xmlPreferences As String, ByVal userState As Object)
+        If (Me.UpdateUserPreferencesOperationCompleted Is Nothing) Then
+            Me.UpdateUserPreferencesOperationCompleted = AddressOf Me.OnUpdateUserPreferencesOperationCompleted
+        End If
+        Me.InvokeAsync("UpdateUserPreferences", New Object() {AuthenticationTicket, UserName, xmlPreferences}, Me.UpdateUserPreferencesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnUpdateUserPreferencesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.UpdateUserPreferencesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent UpdateUserPreferencesCompleted(Me, New UpdateUserPreferencesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/DeleteUser", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function DeleteUser(ByVal AuthenticationTicket As String, ByVal UserName As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("DeleteUser", New Object() {AuthenticationTicket, UserName})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginDeleteUser(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("DeleteUser", New Object() {AuthenticationTicket, UserName}, callback, asyncState)
+    End Function
+    
+    Public Function EndDeleteUser(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub DeleteUserAsync(ByVal AuthenticationTicket As String, ByVal UserName As String)
+        Me.DeleteUserAsync(AuthenticationTicket, UserName, Nothing)
+    End Sub
+    
+    Public Overloads Sub DeleteUserAsync(ByVal AuthenticationTicket As String, ByVal UserName As String, ByVal userState As Object)
+        If (Me.DeleteUserOperationCompleted Is Nothing) Then
+            Me.DeleteUserOperationCompleted = AddressOf Me.OnDeleteUserOperationCompleted
+        End If
+        Me.InvokeAsync("DeleteUser", New Object() {AuthenticationTicket, UserName}, Me.DeleteUserOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnDeleteUserOperationCompleted(ByVal arg As Object)
+        If (Not (Me.DeleteUserCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent DeleteUserCompleted(Me, New DeleteUserCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetUserGroup", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetUserGroup(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("GetUserGroup", New Object() {AuthenticationTicket, DomainName, GroupName})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginGetUserGroup(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("GetUserGroup", New Object() {AuthenticationTicket, DomainName, GroupName}, callback, asyncState)
+    End Function
+    
+    Public Function EndGetUserGroup(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub GetUserGroupAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String)
+        Me.GetUserGroupAsync(AuthenticationTicket, DomainName, GroupName, Nothing)
+    End Sub
+    
+    Public Overloads Sub GetUserGroupAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String, ByVal userState As Object)
+        If (Me.GetUserGroupOperationCompleted Is Nothing) Then
+            Me.GetUserGroupOperationCompleted = AddressOf Me.OnGetUserGroupOperationCompleted
+        End If
+        Me.InvokeAsync("GetUserGroup", New Object() {AuthenticationTicket, DomainName, GroupName}, Me.GetUserGroupOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetUserGroupOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetUserGroupCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetUserGroupCompleted(Me, New GetUserGroupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetGlobalGroups", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetGlobalGroups(ByVal AuthenticationTicket As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("GetGlobalGroups", New Object() {AuthenticationTicket})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginGetGlobalGroups(ByVal AuthenticationTicket As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("GetGlobalGroups", New Object() {AuthenticationTicket}, callback, asyncState)
+    End Function
+    
+    Public Function EndGetGlobalGroups(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub GetGlobalGroupsAsync(ByVal AuthenticationTicket As String)
+        Me.GetGlobalGroupsAsync(AuthenticationTicket, Nothing)
+    End Sub
+    
+    Public Overloads Sub GetGlobalGroupsAsync(ByVal AuthenticationTicket As String, ByVal userState As Object)
+        If (Me.GetGlobalGroupsOperationCompleted Is Nothing) Then
+            Me.GetGlobalGroupsOperationCompleted = AddressOf Me.OnGetGlobalGroupsOperationCompleted
+        End If
+        Me.InvokeAsync("GetGlobalGroups", New Object() {AuthenticationTicket}, Me.GetGlobalGroupsOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetGlobalGroupsOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetGlobalGroupsCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetGlobalGroupsCompleted(Me, New GetGlobalGroupsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetLocalGroups", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetLocalGroups(ByVal AuthenticationTicket As String, ByVal DomainName As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("GetLocalGroups", New Object() {AuthenticationTicket, DomainName})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginGetLocalGroups(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("GetLocalGroups", New Object() {AuthenticationTicket, DomainName}, callback, asyncState)
+    End Function
+    
+    Public Function EndGetLocalGroups(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub GetLocalGroupsAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String)
+        Me.GetLocalGroupsAsync(AuthenticationTicket, DomainName, Nothing)
+    End Sub
+    
+    Public Overloads Sub GetLocalGroupsAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal userState As Object)
+        If (Me.GetLocalGroupsOperationCompleted Is Nothing) Then
+            Me.GetLocalGroupsOperationCompleted = AddressOf Me.OnGetLocalGroupsOperationCompleted
+        End If
+        Me.InvokeAsync("GetLocalGroups", New Object() {AuthenticationTicket, DomainName}, Me.GetLocalGroupsOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetLocalGroupsOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetLocalGroupsCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetLocalGroupsCompleted(Me, New GetLocalGroupsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CreateUserGroup", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CreateUserGroup(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String) As System.Xml.XmlNode
+        Dim results() As Object = Me.Invoke("CreateUserGroup", New Object() {AuthenticationTicket, DomainName, GroupName})
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Function BeginCreateUserGroup(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Return Me.BeginInvoke("CreateUserGroup", New Object() {AuthenticationTicket, DomainName, GroupName}, callback, asyncState)
+    End Function
+    
+    Public Function EndCreateUserGroup(ByVal asyncResult As System.IAsyncResult) As System.Xml.XmlNode
+        Dim results() As Object = Me.EndInvoke(asyncResult)
+        Return CType(results(0),System.Xml.XmlNode)
+    End Function
+    
+    Public Overloads Sub CreateUserGroupAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String)
+        Me.CreateUserGroupAsync(AuthenticationTicket, DomainName, GroupName, Nothing)
+    End Sub
+    
+    Public Overloads Sub CreateUserGroupAsync(ByVal AuthenticationTicket As String, ByVal DomainName As String, ByVal GroupName As String, ByVal userState As Object)
+        If (Me.CreateUserGroupOperationCompleted Is Nothing) Then
+            Me.CreateUserGroupOperationCompleted = AddressOf Me.OnCreateUserGroupOperationCompleted
+        End If
+        Me.InvokeAsync("CreateUserGroup", New Object() {AuthenticationTicket, DomainName, GroupName}, Me.CreateUserGroupOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCreateUserGroupOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CreateUserGroupCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CreateUserGroupCompleted(Me, New CreateUserGroupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
     End Sub
     
 End Class
